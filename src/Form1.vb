@@ -18,6 +18,10 @@ Public Class Form1
 
 #Region "Form1 Load, Resize, Closed"
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'ZG1 hat sein Fenster schon vor dem Formular; unter Mono kommt es erst durch erneutes Hinzufuegen ins Formular
+        Me.Controls.Remove(ZG1)
+        Me.Controls.Add(ZG1)
+
         'Bereich am Fensteranfang ausblenden
         ZG1.Visible = False
         GroupBox1.Visible = False
