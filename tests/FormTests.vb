@@ -82,6 +82,7 @@ Public Class FormTests
     <Fact>
     Public Sub ClosingStoresOnlyAValidBirthday()
         Using f As New Form1
+            Settings()("Geburtstag") = Nothing
             Ctl(f, "TextBox1").Text = "24.12.1980"
             Run(f, "Form1_FormClosing", f, Nothing)
             Assert.Equal(#12/24/1980#, Settings()("Geburtstag"))
