@@ -259,7 +259,7 @@ Public Class frmInfo
 
       '7. theorie p7 +p7_1 + p7_2 + p7_3
       'p7
-      strTheorie7 = "Schlaftherapien als letzter Ausweg."
+      strTheorie7 = "Schlaftherapien als letzter Ausweg." & System.Environment.NewLine
       Dim strTheorie7_1 As String = "Nachts überwältigt der Schlaf den Erschöpften mit solcher Macht, dass er es nicht einmal merkt: Er sackt plötzlich mit weit aufgerissenen Augen in einen sekundenlangen Mikroschlaf, in dem er mechanisch " & _
       "weiterhandelt, aber nichts mehr wahrnimmt. Bei Busfahrern, Lokführern und Piloten sind nächtliche Mikroschlaf-Episoden geradezu normal." & System.Environment.NewLine & System.Environment.NewLine
 

@@ -60,6 +60,8 @@ Public Class FormTests
                 Run(f, "Button" & i & "_Click", f, EventArgs.Empty)
                 Assert.StartsWith(topics(i - 1) & Environment.NewLine, Ctl(f, "txtInfo").Text)
             Next
+            Run(f, "Button2_Click", f, EventArgs.Empty)
+            Assert.Contains("Schlaftherapien als letzter Ausweg." & Environment.NewLine & "Nachts", Ctl(f, "txtInfo").Text)
         End Using
     End Sub
 
