@@ -76,13 +76,11 @@ Public Class Form1
     Private Function calcDateDiff(ByVal d1 As Date, ByVal d2 As Date) As DateDiff
 
 
-        'Anzahl der Tage
-        Dim diffDay As Integer = d2.Day - d1.Day
         'Anzahl der Jahre
         Dim diffYear As Integer = d2.Year - d1.Year
         'neues Datum (Tag=d1, Monat=d1, Jahr=d1+Differenz Jahre)
         Dim tmpDate As Date = d1.AddYears(diffYear)
-        Dim diffMonth, ymd As Integer
+        Dim diffMonth, diffDay As Integer
         ' Anniversary not yet reached this year, so one year fewer.
         If tmpDate > d2 Then
             diffYear -= 1
@@ -99,12 +97,12 @@ Public Class Form1
         diffMonth = (diffMonth + 12) Mod 12
         tmpDate = tmpDate.AddMonths(diffMonth)
 
-        ymd = d2.Subtract(tmpDate).Days
+        diffDay = d2.Subtract(tmpDate).Days
 
         Dim retVal As DateDiff
         retVal.years = diffYear
         retVal.months = diffMonth
-        retVal.days = ymd
+        retVal.days = diffDay
         Return retVal
     End Function
 
