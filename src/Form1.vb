@@ -197,9 +197,7 @@ Public Class Form1
         For di = 0 To 25 Step 1
             Dim datum As New XDate(tag.Year, tag.Month, di + tag.Day)
 
-            Dim xdat As XDate = datum
-
-            myX = xdat.XLDate
+            myX = datum.XLDate
 
             ' Sine period is 23 days, because 2π/23 = π/11.5; likewise 28, 33 and 38 below with
             ' half-periods 14, 16.5 and 19. Adding the cycle position makes di = 0 start at
@@ -243,12 +241,10 @@ Public Class Form1
 
         Dim datum2 As New XDate(tag.Year, tag.Month, tag.Day)
 
-        Dim ydat As XDate = datum2
-
-        Dim myY As Double = ydat.XLDate
+        Dim myXStart As Double = datum2.XLDate
         ' Shows 21 of the 26 plotted days.
-        myPane.XAxis.Scale.Min = myY
-        myPane.XAxis.Scale.Max = myY + 20
+        myPane.XAxis.Scale.Min = myXStart
+        myPane.XAxis.Scale.Max = myXStart + 20
         ' Margin of 0.1 around the sine range of -1 to 1.
         myPane.YAxis.Scale.Min = -1.1
         myPane.YAxis.Scale.Max = +1.1
